@@ -1,0 +1,56 @@
+Partial Class Main_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents EasyStartButton As System.Windows.Forms.Button
+    Friend WithEvents EasyActLabel1 As System.Windows.Forms.Label
+    Friend WithEvents EasyAct1ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents EasyMonitorGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents EasyPosLabel As System.Windows.Forms.Label
+    Friend WithEvents EasymmLabel As System.Windows.Forms.Label
+    Friend WithEvents EasyPosTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents EasyStopLabel As System.Windows.Forms.Label
+    Friend WithEvents EasyErrorTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents EasyOrgLabel As System.Windows.Forms.Label
+    Friend WithEvents EasyErrorLabel As System.Windows.Forms.Label
+    Friend WithEvents EasyStartLabel As System.Windows.Forms.Label
+    Friend WithEvents EasyPos0Label As System.Windows.Forms.Label
+    Friend WithEvents EasyPos1Label As System.Windows.Forms.Label
+    Friend WithEvents EasyPos2Label As System.Windows.Forms.Label
+    Friend WithEvents EasyPos3Label As System.Windows.Forms.Label
+    Friend WithEvents EasyPos4Label As System.Windows.Forms.Label
+    Friend WithEvents EasyHoldLabel As System.Windows.Forms.Label
+    Friend WithEvents EasyInposLabel As System.Windows.Forms.Label
+    Friend WithEvents EasyBusyLabel As System.Windows.Forms.Label
+    Friend WithEvents EasyReadyLabel As System.Windows.Forms.Label
+    Friend WithEvents EasyCautionLabel As System.Windows.Forms.Label
+    Friend WithEvents EasyTimer As System.Windows.Forms.Timer
+    Friend WithEvents EasyActLabel31 As System.Windows.Forms.Label
+    Friend WithEvents EasyActLabel11 As System.Windows.Forms.Label
+    Friend WithEvents スライダToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2G10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2G10S10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2G10S30ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2G10S50ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2G10H10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2G10H30ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2G10H50ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2G12ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2G12S20ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2G12S40ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2G12S60ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2G12S80ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2G12H20ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2G12H40ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2G12H60ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2G12H80ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2G16ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2G16S20ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2G16S40ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2G16S60ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2G16S100ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2G16H20ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2G16H40ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2G16H60ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2G16H100ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

@@ -1,0 +1,51 @@
+Partial Class Main_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents EW2HL8ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2HL18ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EW2HL28ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 初期化エラー履歴ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents COM設定ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RS485アドレス取得ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents エラー履歴取得ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 初期化パラメータToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents バージョン情報ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 運転ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 原点復帰ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents スタートToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ストップToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Timer3 As System.Windows.Forms.Timer
+    Friend WithEvents Timer4 As System.Windows.Forms.Timer
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents DataGridViewPNT As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewPRM As System.Windows.Forms.DataGridView
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents Size_Set As System.Windows.Forms.Button
+    Friend WithEvents SIZE_Saisyou_Iti As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents SIZE_Saidai_Iti As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents SIZE_Sokudo As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents SIZE_Houkou As System.Windows.Forms.ComboBox
+    Friend WithEvents SIZE_Hajiryoku As System.Windows.Forms.ComboBox
+    Friend WithEvents SIZE_Saidai As System.Windows.Forms.Button
+    Friend WithEvents SIZE_Saisyou As System.Windows.Forms.Button
+    Friend WithEvents SIZE_Mukou As System.Windows.Forms.Button
+    Friend WithEvents SIZE_Yuukou As System.Windows.Forms.Button
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents DEMOSTOP As System.Windows.Forms.Button
+    Friend WithEvents DEMOSTART As System.Windows.Forms.Button
+    Friend WithEvents O_ZON As System.Windows.Forms.Label
+    Friend WithEvents I_STOP As System.Windows.Forms.Label
+    Friend WithEvents II_ORG As System.Windows.Forms.Label
+End Class
