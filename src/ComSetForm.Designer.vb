@@ -74,7 +74,6 @@ Partial Class ComSetForm
         '
         Me.SerialPort1.BaudRate = 115200
         Me.SerialPort1.Parity = System.IO.Ports.Parity.Odd
-        Me.SerialPort1.ParityReplace = CType(255, Byte)
         '
         'Timer1
         '

@@ -16,6 +16,44 @@ Module ConstantData
     Public Const PRM_NUM = 100      'シリーズの最大パラメータ数
     Public Const TeachTimes = 3     '教示データ送信回数
     Public Const FREE_COMMAND_LINES = 26    '任意コマンドの送信最大行数
+
+    Public Const CHR_0 = &H30           '"0"
+    Public Const CHR_A = &H41           '"A"
+    Public Const CHR_CAMMA = &H2C       '","
+    Public Const CHR_QUESTION = &H3F    '"?"
+    Public Const CHR_P = &H50           '"P"
+    Public Const CHR_R = &H52           '"R"
+    Public Const CHR_M = &H4D           '"M"
+
+    'パラメータ0(機種番号) - 10 の値
+    Public Const PRM_0 = &H0
+    Public Const PRM_1 = &H1
+    Public Const PRM_2 = &H2
+    Public Const PRM_5 = &H5
+    Public Const PRM_6 = &H6
+    Public Const PRM_7 = &H7
+    Public Const PRM_A = &HA
+    Public Const PRM_B = &HB
+    Public Const PRM_C = &HC
+    Public Const PRM_D = &HD
+    Public Const PRM_F = &HF
+    Public Const PRM_10 = &H10
+    Public Const PRM_11 = &H11
+    Public Const PRM_12 = &H12
+    Public Const PRM_14 = &H14
+    Public Const PRM_15 = &H15
+    Public Const PRM_16 = &H16
+    Public Const PRM_17 = &H17
+    Public Const PRM_19 = &H19
+    Public Const PRM_1A = &H1A
+    Public Const PRM_1B = &H1B
+    Public Const PRM_1C = &H1C
+    Public Const PRM_3E = &H3E
+    Public Const PRM_3F = &H3F
+    Public Const PRM_40 = &H40
+    Public Const PRM_48 = &H48
+    Public Const PRM_49 = &H49
+    Public Const PRM_4A = &H4A
 #End Region
 
 #Region "メッセージボックス応答定数定義"

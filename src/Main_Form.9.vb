@@ -76,6 +76,8 @@ err_close:
 
 
         On Error GoTo err_PRM0_Text_TextChanged
+        ' Mono raises TextChanged once with empty text before the text of a picked list item.
+        If PRM0_Text.Text = "" Then Exit Sub
 
         ' The first two characters of the label must form a number; shorter or non-numeric text
         ' goes to the error label.
