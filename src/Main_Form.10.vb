@@ -32,7 +32,8 @@ Partial Public Class Main_Form
 
     End Sub
 
-    Private Sub DataGridViewPNT_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewPNT.CellValidated
+    ' Under Mono CellValidated comes before the typed text is stored, so the check runs at CellEndEdit.
+    Private Sub DataGridViewPNT_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewPNT.CellEndEdit
         ' Any failed conversion below, such as CSng or Int on non-numeric text, jumps to
         ' Cell_error, which clears the cell.
         On Error GoTo Cell_error
@@ -205,7 +206,8 @@ Cell_error:
             Case Else
         End Select
     End Sub
-    Private Sub DataGridViewPRM_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewPRM.CellValidated
+    ' Under Mono CellValidated comes before the typed text is stored, so the check runs at CellEndEdit.
+    Private Sub DataGridViewPRM_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewPRM.CellEndEdit
 
         Dim X1, x, Y1 As Integer
         Dim buf As String

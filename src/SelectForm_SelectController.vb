@@ -40,7 +40,7 @@ Public Class SelectForm_SelectController
         Exit Sub
 
 COM_SET_Click_Error:
-        MsgBox(SelectMessage.title_problem_error, vbCritical, SelectMessage.title_problem_error)
+        MsgBox(SelectMessage.message_problem_error, vbCritical, SelectMessage.title_problem_error)
     End Sub
 
     ''' <summary>

@@ -43,7 +43,7 @@ Public Class StartTests
 
         Assert.True(Main.Visible)
         Assert.Equal("84:EW2HL28", Main.PRM0_Text.Text)
-        Assert.Equal("3", Main.Act_No.Text)
+        Assert.Equal({"3"}, Main.Act_No.Items.Cast(Of String)())
         Dim grid = Main.DataGridViewPRM
         Assert.Equal(25, grid.Rows.Count)
         Dim numbers = Enumerable.Range(0, 25).Select(Function(r) CInt(grid.Item(0, r).Value)).ToArray()
