@@ -308,6 +308,8 @@ error_label:
             ' The port list is emptied before COM_Settei_Again runs.
             ComSetForm.COM_BOX.Text = ""
             ComSetForm.COM_BOX.Items.Clear()
+            Act_No.Text = ""
+            Act_No.Items.Clear()
             ComSetForm.COM_Settei_Again()
             ComSetForm.Show()
             Me.Hide()

@@ -119,7 +119,9 @@ err_PRM0_Text_TextChanged:
         End Select
     End Sub
 
-    Private Sub Act_No_TextChanged(sender As Object, e As EventArgs) Handles Act_No.TextChanged
+    ' Mono does not always raise TextChanged when the text is set to a listed address after the list
+    ' was emptied; SelectedIndexChanged comes with the new text.
+    Private Sub Act_No_TextChanged(sender As Object, e As EventArgs) Handles Act_No.TextChanged, Act_No.SelectedIndexChanged
 
         On Error GoTo err_Act_No_TextChanged
 

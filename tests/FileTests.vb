@@ -1,6 +1,7 @@
 Imports System.IO
 Imports EW2C_SupportSoftware
 
+<Collection("Program")>
 Public Class FileTests
 
     Private Shared Function TempFile() As String

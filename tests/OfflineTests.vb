@@ -1,6 +1,7 @@
 Imports EW2C_SupportSoftware
 
 ''' <summary>The jobs of the 'Not connected' mode, run through the main window's own controls.</summary>
+<Collection("Program")>
 Public Class OfflineTests
 
     <Fact>
@@ -22,6 +23,8 @@ Public Class OfflineTests
         Assert.Equal(SelectMessage.message_rs485_address_no_error, shown("72:EW2H8", "10"))
         Assert.Equal(SelectMessage.message_problem_error, shown("72:EW2H8", "G"))
         Assert.Equal(SelectMessage.message_problem_error, shown("EW2H8", "0"))
+        Assert.Null(shown("73:EW2H18", "1"))
+        Assert.True(Main.Visible)
     End Sub
 
     <Fact>
@@ -160,7 +163,7 @@ Public Class OfflineTests
         Assert.False(Main.Visible)
         Assert.Equal("Not connected", Forms.ComSetForm.COM_BOX.Text)
 
-        StartOffline("74:EW2H28")
+        StartOffline("74:EW2H28", "5")
         Assert.True(Main.Visible)
         Assert.Equal("74:EW2H28", Main.PRM0_Text.Text)
     End Sub

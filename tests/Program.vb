@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports System.Linq
 Imports EW2C_SupportSoftware
 
 ''' <summary>
@@ -43,12 +44,29 @@ Friend Module Program
     End Sub
 
     ''' <summary>
+    ''' Goes to the port window as a user does from where an earlier test left the program: the
+    ''' first start shows it, the controller selection goes on to the main window, and the main
+    ''' window's COM設定 (Yes, OK) lists the ports again and shows it.
+    ''' </summary>
+    Public Function ToPortWindow() As ComSetForm
+        If Forms.SelectForm_SelectController.Visible Then Forms.SelectForm_SelectController.COM_SET.PerformClick()
+        If Main.Visible Then
+            Using d As New Dialogs(DialogResult.Yes, DialogResult.OK)
+                Main.COM_SETTEI.PerformClick()
+            End Using
+        End If
+        Forms.ComSetForm.Show()
+        Return Forms.ComSetForm
+    End Function
+
+    ''' <summary>
     ''' Starts the program as a user does in its 'Not connected' mode: the port window with
     ''' 'Not connected' and OK, then the controller selection with the given model and address.
+    ''' The address differs from the scan tests' units (0 and 3): a unit found by a scan keeps its
+    ''' model for its address, and picking that address shows that model.
     ''' </summary>
-    Public Sub StartOffline(Optional model As String = "72:EW2H8", Optional address As String = "0")
-        Dim com = Forms.ComSetForm
-        com.Show()
+    Public Sub StartOffline(Optional model As String = "72:EW2H8", Optional address As String = "1")
+        Dim com = ToPortWindow()
         com.COM_BOX.Text = "Not connected"
         com.COM_SET.PerformClick()
         Dim pick = Forms.SelectForm_SelectController
@@ -57,3 +75,22 @@ Friend Module Program
         pick.COM_SET.PerformClick()
     End Sub
 End Module
+
+''' <summary>
+''' All tests share the program's one set of windows; at the end they are disposed while the
+''' window system still runs, so that Mono's finalizers do not dispose them at exit.
+''' </summary>
+<CollectionDefinition("Program")>
+Public Class ProgramCollection
+    Implements ICollectionFixture(Of ProgramWindows)
+End Class
+
+Public NotInheritable Class ProgramWindows
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+    End Sub
+End Class

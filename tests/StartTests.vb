@@ -1,5 +1,6 @@
 Imports EW2C_SupportSoftware
 
+<Collection("Program")>
 Public Class StartTests
 
     <Fact>
@@ -39,11 +40,11 @@ Public Class StartTests
 
     <Fact>
     Public Sub ModelAndAddressOpenTheMainWindowWithThatModelsParameters()
-        StartOffline("84:EW2HL28", "3")
+        StartOffline("84:EW2HL28", "2")
 
         Assert.True(Main.Visible)
         Assert.Equal("84:EW2HL28", Main.PRM0_Text.Text)
-        Assert.Equal({"3"}, Main.Act_No.Items.Cast(Of String)())
+        Assert.Equal("2", Main.Act_No.Text)
         Dim grid = Main.DataGridViewPRM
         Assert.Equal(25, grid.Rows.Count)
         Dim numbers = Enumerable.Range(0, 25).Select(Function(r) CInt(grid.Item(0, r).Value)).ToArray()

@@ -11,7 +11,7 @@ packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages:
 runner="$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 cd "$root/tests/bin/Debug/net48"
 MONO_CONFIG="$root/stubs/mono-config" MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x900x24" \
-  mono "$runner" EW2CSupportSoftware.Tests.dll -noappdomain "$@" | tee test-output.txt
+  timeout 1200 mono "$runner" EW2CSupportSoftware.Tests.dll -noappdomain "$@" | tee test-output.txt
 status=${PIPESTATUS[0]}
 summary=$(grep -E 'Total: [0-9]+' test-output.txt | tail -n 1)
 total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<< "$summary")

@@ -1,7 +1,8 @@
 ' Stand-in for the chain of actuator controllers on the RS485 line (not the real device).
 ' Usage: mono ControllerStandIn.exe [COM<n>] <addr>:<model> ...   e.g. COM3 0:10 3:72
 ' Opens a pty pair, links its slave as COM<n> in the working folder, prints READY, then answers
-' each "@<addr>,<command>" CR frame from the unit at that address (silence for no unit).
+' each "@<addr>,<command>" CR frame from the unit at that address (silence for no unit; with
+' no units given, the line stays silent).
 ' Logs each frame received (">") and reply sent ("<") to stderr.
 Imports System.Collections.Generic
 Imports System.IO
@@ -29,10 +30,6 @@ Module Program
             End If
             units.Add(New Unit(addr, model))
         Next
-        If units.Count = 0 Then
-            Console.Error.WriteLine("usage: ControllerStandIn.exe [COM<n>] <addr>:<model> ...")
-            Return 2
-        End If
 
         Dim slavePath As String = Nothing, slaveFd As Integer
         Dim master = Pty.OpenPair(slavePath, slaveFd)
