@@ -87,7 +87,12 @@ Friend Module Connected
                 Await WaitFor(Function() Not Main.Timer3.Enabled) ' the loop has started
                 Main.Show() ' where a failed script left it hidden; command 50 comes from this window
                 Command = 50
-                Await WaitFor(Function() Not Forms.ComSetForm.SerialPort1.IsOpen)
+                Try
+                    Await WaitFor(Function() Not Forms.ComSetForm.SerialPort1.IsOpen)
+                Catch ex As TimeoutException
+                    Console.WriteLine("frames on the line:" & vbLf & line.Log)
+                    Throw New TimeoutException("the loop did not end; command " & Command & ", boxes: " & String.Join(" / ", leftOpen.Texts), ex)
+                End Try
             End Using
         End If
         If failure IsNot Nothing Then
@@ -99,6 +104,14 @@ Friend Module Connected
     ''' <summary>The scan's end: the main window shown and its command loop started.</summary>
     Public Function MainWindowConnected() As Task
         Return WaitFor(Function() Main.Visible AndAlso Not Forms.DG_Chain_Check.Visible AndAlso Not Main.Timer3.Enabled)
+    End Function
+
+    ''' <summary>
+    ''' The loop is idle (56, or 49 for the status poll). A button pressed while the loop ends a
+    ''' command that has the same number is taken for that command and dropped.
+    ''' </summary>
+    Public Function Idle() As Task
+        Return WaitFor(Function() Command = 56 OrElse Command = 49)
     End Function
 
     ''' <summary>The command M_LOOP_1 runs next, as the program's buttons set it.</summary>
