@@ -1386,7 +1386,7 @@ Partial Public Class Main_Form
                                 Do While ActPosMoveTimer.Enabled = True
                                     Application.DoEvents()
                                 Loop
-                                If Teach_Sentaku = True Then
+                                If Mokuhyou.Checked = True Then
                                     Call command_sousin("?TPOS")
                                     Call jusin_kaisuu_hyouji(1, 15, 26, True) '移動時間or停止時間
                                     受信データ.Text = ""
@@ -1397,10 +1397,10 @@ Partial Public Class Main_Form
                                 End If
                             Loop
                             ' An empty Suuti_Input.Tag means teaching finished normally, so the
-                            ' position is stored (unless Teach_Sentaku) and the axis homed. A
+                            ' position is stored (unless Mokuhyou is checked) and the axis homed. A
                             ' non-empty Tag is cleared and only the end message is shown.
                             If Suuti_Input.Tag = "" Then
-                                If Teach_Sentaku = True Then
+                                If Mokuhyou.Checked = True Then
                                     Call MsgBox(SelectMessage.message_org_check, MsgBoxStyle.OkOnly, SelectMessage.title_teaching)
                                 Else
                                     ' The taught position is sent in hundredths: 12.5 becomes
@@ -1618,7 +1618,7 @@ LOOP_END_2:
                                     Call jusin_kaisuu_hyouji(1, 30, 30, True)
                                 Loop
                         End Select
-                        If Teach_Sentaku = True Then
+                        If Mokuhyou.Checked = True Then
 
                             Call command_sousin("?TPOS")
                             Call jusin_kaisuu_hyouji(1, 30, 26, True)
@@ -1708,7 +1708,7 @@ LOOP_END_2:
                                     Call jusin_kaisuu_hyouji(1, 30, 30, True)
                                 Loop
                         End Select
-                        If Teach_Sentaku = True Then
+                        If Mokuhyou.Checked = True Then
 
                             Call command_sousin("?TPOS")
                             Call jusin_kaisuu_hyouji(1, 30, 26, True)
@@ -1755,9 +1755,9 @@ LOOP_END_2:
                     Call command_sousin("WPRM,35," & DataGridViewPRM.Item(1, 20).Value)
                     Call jusin_kaisuu_hyouji(1, 100, "", True)
                     Call Bar_End()
-                    ' Case 39 homes afterwards unless Teach_Sentaku is set. Case 46 writes the
+                    ' Case 39 homes afterwards unless Mokuhyou is checked. Case 46 writes the
                     ' same row 20 value without homing.
-                    If Teach_Sentaku = True Then
+                    If Mokuhyou.Checked = True Then
                         '特に無し
                     Else
                         Call command_sousin("ORG")

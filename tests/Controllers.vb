@@ -1,3 +1,4 @@
+Imports System.Linq
 Imports System.Diagnostics
 Imports System.IO
 Imports System.Text
@@ -84,11 +85,11 @@ Friend Module Connected
         End Try
         If Forms.ComSetForm.SerialPort1.IsOpen Then
             Using leftOpen As New Dialogs() ' a box the script left open gets its default answer
-                Await WaitFor(Function() Not Main.Timer3.Enabled) ' the loop has started
+                Await WaitFor(AddressOf LoopRunning)
                 Main.Show() ' where a failed script left it hidden; command 50 comes from this window
                 Command = 50
                 Try
-                    Await WaitFor(Function() Not Forms.ComSetForm.SerialPort1.IsOpen)
+                    Await WaitFor(Function() Not LoopRunning())
                 Catch ex As TimeoutException
                     Console.WriteLine("frames on the line:" & vbLf & line.Log)
                     Throw New TimeoutException("the loop did not end; command " & Command & ", boxes: " & String.Join(" / ", leftOpen.Texts), ex)
@@ -103,7 +104,15 @@ Friend Module Connected
 
     ''' <summary>The scan's end: the main window shown and its command loop started.</summary>
     Public Function MainWindowConnected() As Task
-        Return WaitFor(Function() Main.Visible AndAlso Not Forms.DG_Chain_Check.Visible AndAlso Not Main.Timer3.Enabled)
+        Return WaitFor(Function() Main.Visible AndAlso Not Forms.DG_Chain_Check.Visible AndAlso LoopRunning())
+    End Function
+
+    ''' <summary>
+    ''' The program's command loop M_LOOP_1 is running: the script resumes inside its message
+    ''' pumping, so the loop is on the stack.
+    ''' </summary>
+    Public Function LoopRunning() As Boolean
+        Return New StackTrace().GetFrames().Any(Function(f) f.GetMethod().Name = "M_LOOP_1")
     End Function
 
     ''' <summary>

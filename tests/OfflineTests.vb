@@ -45,6 +45,7 @@ Public Class OfflineTests
     <Fact>
     Public Sub TactTimeGrowsWithTheDistanceAndEmptyInputShowsTheError()
         StartOffline("10:EW2G10S-10")
+        Main.CalTeachTabControl.SelectedIndex = 0
         Main.SetA_SpeedTextBox.Text = "100"
         Main.SetA_KyoriTextBox.Text = "10"
         Main.SetA_CalculationButton.PerformClick()

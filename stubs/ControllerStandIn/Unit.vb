@@ -326,9 +326,14 @@ Friend Class Unit
             Case "X-" : StartMove(Pos - Num(Params(25)) / 100, 10, "0,1,0,1")
             Case "XINC" : StartJog(Num(Params(24)))
             Case "XDEC" : StartJog(-Num(Params(24)))
-            Case "GMAX", "GMIN" ' a workpiece halfway to the stroke end: hold there
-                StartMove((Pos + If(f(1) = "O", HighEnd(), LowEnd())) / 2, Num(f(2)), "1,0,0,1")
-                SizeParam = If(f(0) = "GMAX", 31, 32)
+            Case "GMAX", "GMIN" ' a workpiece halfway to the stroke end: hold there; none when already at that end
+                Dim strokeEnd = If(f(1) = "O", HighEnd(), LowEnd())
+                If Math.Abs(strokeEnd - Position()) < 0.005 Then
+                    StartMove(strokeEnd, Num(f(2)), "0,1,0,1")
+                Else
+                    StartMove((Position() + strokeEnd) / 2, Num(f(2)), "1,0,0,1")
+                    SizeParam = If(f(0) = "GMAX", 31, 32)
+                End If
             Case "DEMO"
                 Demo = True
                 StartMove(If(Pos >= HighEnd(), LowEnd(), HighEnd()), 10, "0,1,0,1")
