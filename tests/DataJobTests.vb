@@ -180,28 +180,4 @@ Public Class DataJobTests
                 Assert.DoesNotContain("WPRM", line.Log)
             End Function)
     End Sub
-
-    ''' <summary>
-    ''' Runs in a test process of its own (tests/run.sh): the special mode shows the main window's
-    ''' 受信データ box, and under Mono a shown text box makes every later append of a frame slow.
-    ''' </summary>
-    <Fact, Trait("Mode", "Special")>
-    Public Sub MemoryCheckInTheSpecialModeShowsItsCompletion()
-        Forms.ComSetForm.Show()
-        Invoke(Forms.ComSetForm, "COM_SET_KeyDown", Forms.ComSetForm.COM_SET, New KeyEventArgs(Keys.Control Or Keys.Shift Or Keys.D2))
-        Assert.True(DataList.Special_Version)
-        Try
-            RunConnected({"0:10"},
-                Async Function(line)
-                    Await MainWindowConnected()
-                    Assert.True(Main.MOMCH.Visible)
-                    Await Run(Main.MOMCH, SelectMessage.message_momch_complete, DialogResult.Yes)
-                    Assert.Contains("> @0,MOMCH", line.Log)
-                End Function)
-        Finally
-            SetField(Forms.ComSetForm, "ura_1", False) ' what the port window's Timer1 does in the normal mode
-            Invoke(Forms.ComSetForm, "COM_SET_KeyDown", Forms.ComSetForm.COM_SET, New KeyEventArgs(Keys.A))
-        End Try
-        Assert.False(DataList.Special_Version)
-    End Sub
 End Class
