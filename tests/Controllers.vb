@@ -43,6 +43,11 @@ Friend NotInheritable Class Controllers
         End Get
     End Property
 
+    ''' <summary>Freezes (True) or resumes the stand-in: a frozen line answers nothing.</summary>
+    Public Sub Freeze(frozen As Boolean)
+        Process.Start(New ProcessStartInfo("kill", If(frozen, "-STOP ", "-CONT ") & StandIn.Id) With {.UseShellExecute = False}).WaitForExit()
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         If Not StandIn.HasExited Then StandIn.Kill()
         StandIn.WaitForExit()
@@ -119,8 +124,12 @@ Friend Module Connected
     ''' The loop is idle (56, or 49 for the status poll). A button pressed while the loop ends a
     ''' command that has the same number is taken for that command and dropped.
     ''' </summary>
-    Public Function Idle() As Task
-        Return WaitFor(Function() Command = 56 OrElse Command = 49)
+    Public Async Function Idle() As Task
+        Try
+            Await WaitFor(Function() Command = 56 OrElse Command = 49)
+        Catch ex As TimeoutException
+            Throw New TimeoutException("the loop stays on command " & Command, ex)
+        End Try
     End Function
 
     ''' <summary>The command M_LOOP_1 runs next, as the program's buttons set it.</summary>

@@ -72,6 +72,23 @@ Public Class MotionTests
     End Sub
 
     <Fact>
+    Public Sub AUnitThatDoesNotAnswerShowsNoReply()
+        RunConnected({"0:10"},
+            Async Function(line)
+                Await MainWindowConnected()
+                Await Idle()
+                line.Freeze(True)
+                Try
+                    Dim shown = Await Press(AddressOf Main.R_ERR.PerformClick, SelectMessage.message_error_occurred, DialogResult.Yes)
+                    Assert.Contains(SelectMessage.message_reseive_no_error, shown.Texts)
+                Finally
+                    line.Freeze(False)
+                End Try
+                Await Press(AddressOf Main.R_ERR.PerformClick, SelectMessage.message_reseive_complete, DialogResult.Yes)
+            End Function)
+    End Sub
+
+    <Fact>
     Public Sub DemoStartsAndStops()
         RunConnected({"0:10"},
             Async Function(line)
@@ -178,6 +195,7 @@ Public Class MotionTests
                 Invoke(Main, "Kai_MouseUp", Main.Kai, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
                 Await Idle()
                 Assert.Equal("0.10", Main.Teach_Pos.Text)
+                Assert.Contains("STOP" & vbCrLf & "61:", Main.NG_Box.Text) ' released: the stop's reply is shown
                 Invoke(Main, "Hei_MouseDown", Main.Hei, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
                 Await WaitFor(Function() line.Log.Contains("> @0,X-"))
                 Invoke(Main, "Hei_MouseUp", Main.Hei, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
