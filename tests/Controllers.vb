@@ -151,4 +151,19 @@ Friend Module Connected
             Await Task.Delay(20)
         Loop
     End Function
+
+    ''' <summary>Presses a button or item and waits for the program's box with the given text.</summary>
+    Public Async Function Press(click As Action, until As String, ParamArray answers() As Object) As Task(Of Dialogs)
+        Await Idle()
+        Dim d As New Dialogs(answers)
+        click()
+        Try
+            Await WaitFor(Function() d.Texts.Contains(until))
+        Catch ex As TimeoutException
+            Throw New TimeoutException("boxes shown: " & String.Join(" / ", d.Texts), ex)
+        Finally
+            d.Dispose()
+        End Try
+        Return d
+    End Function
 End Module

@@ -8,21 +8,6 @@ Imports EW2C_SupportSoftware
 <Collection("Program")>
 Public Class DataJobTests
 
-    ''' <summary>Clicks a toolbar button or menu item and waits for the program's box with the text.</summary>
-    Private Shared Async Function Run(item As ToolStripItem, until As String, ParamArray answers() As Object) As Task(Of Dialogs)
-        Await Idle()
-        Dim d As New Dialogs(answers)
-        item.PerformClick()
-        Try
-            Await WaitFor(Function() d.Texts.Contains(until))
-        Catch ex As TimeoutException
-            Throw New TimeoutException("boxes shown: " & String.Join(" / ", d.Texts), ex)
-        Finally
-            d.Dispose()
-        End Try
-        Return d
-    End Function
-
     Private Shared Sub SetPoint(row As Integer, ParamArray cells() As String)
         For c = 1 To 5
             Main.DataGridViewPNT(c, row).Value = If(c <= cells.Length, cells(c - 1), "")
@@ -45,18 +30,18 @@ Public Class DataJobTests
                 SetPoint(0, "A", "5.00", "100")
                 SetPoint(1, "U", "7.50", "50", "3")
                 SetPoint(2, "O", "", "20", "5")
-                Await Run(Main.W_PNT, SelectMessage.message_send_complete, DialogResult.Yes)
+                Await Press(AddressOf Main.W_PNT.PerformClick, SelectMessage.message_send_complete, DialogResult.Yes)
                 Assert.Contains("> @0,WPNT,1,U,7.50,50,3", line.Log)
 
                 SetPoint(0) : SetPoint(1) : SetPoint(2, "A", "1.00", "1")
-                Await Run(Main.PNT, SelectMessage.message_reseive_complete, DialogResult.Yes)
+                Await Press(AddressOf Main.PNT.PerformClick, SelectMessage.message_reseive_complete, DialogResult.Yes)
                 Assert.Equal("A|5.00|100|", Point(0))
                 Assert.Equal("U|7.50|50|3", Point(1))
                 Assert.Equal("O||20|5", Point(2))
                 Assert.Equal("|||", Point(3))
 
                 SetPoint(3, "A", "1.00", "5000")
-                Dim refused = Await Run(Main.W_PNT, SelectMessage.message_send_data_error1 & 3 & SelectMessage.message_send_data_error2, DialogResult.Yes)
+                Dim refused = Await Press(AddressOf Main.W_PNT.PerformClick, SelectMessage.message_send_data_error1 & 3 & SelectMessage.message_send_data_error2, DialogResult.Yes)
                 Assert.Contains("NG", Main.NG_Box.Text)
             End Function)
     End Sub
@@ -95,13 +80,13 @@ Public Class DataJobTests
                 Await MainWindowConnected()
                 Dim prm = Main.DataGridViewPRM
                 Main.SettingTabControl.SelectedIndex = 1
-                Await Run(Main.PRM, SelectMessage.message_reseive_complete, DialogResult.Yes)
+                Await Press(AddressOf Main.PRM.PerformClick, SelectMessage.message_reseive_complete, DialogResult.Yes)
                 Assert.Equal("1000", CStr(prm(1, 1).Value))
                 prm(1, 1).Value = 900 : prm(1, 13).Value = 900 : prm(1, 20).Value = 50
-                Await Run(Main.W_PRM, SelectMessage.message_send_complete, DialogResult.Yes)
+                Await Press(AddressOf Main.W_PRM.PerformClick, SelectMessage.message_send_complete, DialogResult.Yes)
                 Assert.Contains("> @0,WPRM,35,50", line.Log)
                 prm(1, 1).Value = 0
-                Await Run(Main.PRM, SelectMessage.message_reseive_complete, DialogResult.Yes)
+                Await Press(AddressOf Main.PRM.PerformClick, SelectMessage.message_reseive_complete, DialogResult.Yes)
                 Assert.Equal("900", CStr(prm(1, 1).Value))
 
                 ' One row: its send button writes it, its receive button reads it.
@@ -111,13 +96,13 @@ Public Class DataJobTests
                 Await ClickCell(prm, 7, 7, SelectMessage.message_reseive_complete)
                 Assert.Equal("8", CStr(prm(1, 7).Value))
 
-                Await Run(Main.I_PRM, SelectMessage.message_init_complete, DialogResult.Yes)
+                Await Press(AddressOf Main.I_PRM.PerformClick, SelectMessage.message_init_complete, DialogResult.Yes)
                 Assert.Contains("> @0,IPRM,10", line.Log)
                 Assert.Equal("1000", CStr(prm(1, 1).Value))
                 Assert.Equal("10", CStr(prm(1, 7).Value))
 
                 ' The model menu initialises the unit for another model.
-                Await Run(Main.EW2G12H40ToolStripMenuItem, SelectMessage.message_init_complete, DialogResult.Yes)
+                Await Press(AddressOf Main.EW2G12H40ToolStripMenuItem.PerformClick, SelectMessage.message_init_complete, DialogResult.Yes)
                 Assert.Contains("> @0,IPRM,26", line.Log)
                 Assert.Equal("26:EW2G12H-40", Main.PRM0_Text.Text)
                 Assert.Equal("4000", CStr(prm(1, 13).Value))
@@ -138,12 +123,12 @@ Public Class DataJobTests
                     Await WaitFor(Function() line.Log.Contains("< NG,32"))
                     Await Idle()
                 End Using
-                Await Run(Main.R_ERR, SelectMessage.message_reseive_complete, DialogResult.Yes)
+                Await Press(AddressOf Main.R_ERR.PerformClick, SelectMessage.message_reseive_complete, DialogResult.Yes)
                 Dim shown = Main.Err_Rireki1.Text & Main.Err_Rireki2.Text & Main.Err_Rireki3.Text & Main.Err_Rireki4.Text
                 Assert.Contains("32", shown)
-                Await Run(Main.I_ERR, SelectMessage.message_init_complete, DialogResult.Yes)
+                Await Press(AddressOf Main.I_ERR.PerformClick, SelectMessage.message_init_complete, DialogResult.Yes)
                 Assert.Equal("", Main.Err_Rireki1.Text & Main.Err_Rireki2.Text)
-                Await Run(Main.R_ERR, SelectMessage.message_reseive_complete, DialogResult.Yes)
+                Await Press(AddressOf Main.R_ERR.PerformClick, SelectMessage.message_reseive_complete, DialogResult.Yes)
                 Assert.DoesNotContain("32", Main.Err_Rireki1.Text & Main.Err_Rireki2.Text & Main.Err_Rireki3.Text & Main.Err_Rireki4.Text)
             End Function)
     End Sub
@@ -153,14 +138,14 @@ Public Class DataJobTests
         RunConnected({"0:72"},
             Async Function(line)
                 Await MainWindowConnected()
-                Await Run(Main.PNT, SelectMessage.message_reseive_complete, DialogResult.Yes)
-                Await Run(Main.PRM, SelectMessage.message_reseive_complete, DialogResult.Yes)
-                Await Run(Main.VERIFICATION, SelectMessage.message_verify_ok, DialogResult.Yes)
+                Await Press(AddressOf Main.PNT.PerformClick, SelectMessage.message_reseive_complete, DialogResult.Yes)
+                Await Press(AddressOf Main.PRM.PerformClick, SelectMessage.message_reseive_complete, DialogResult.Yes)
+                Await Press(AddressOf Main.VERIFICATION.PerformClick, SelectMessage.message_verify_ok, DialogResult.Yes)
 
                 Main.DataGridViewPRM(1, 5).Value = 123
-                Await Run(Main.VERIFICATION, SelectMessage.message_send_data_error1 & 8 & SelectMessage.message_send_data_error4, DialogResult.Yes)
+                Await Press(AddressOf Main.VERIFICATION.PerformClick, SelectMessage.message_send_data_error1 & 8 & SelectMessage.message_send_data_error4, DialogResult.Yes)
                 SetPoint(6, "A", "1.00", "10")
-                Await Run(Main.VERIFICATION, SelectMessage.message_send_data_error1 & 6 & SelectMessage.message_send_data_error3, DialogResult.Yes)
+                Await Press(AddressOf Main.VERIFICATION.PerformClick, SelectMessage.message_send_data_error1 & 6 & SelectMessage.message_send_data_error3, DialogResult.Yes)
             End Function)
     End Sub
 
@@ -169,7 +154,7 @@ Public Class DataJobTests
         RunConnected({"0:10"},
             Async Function(line)
                 Await MainWindowConnected()
-                Dim box = Await Run(Main.Ver, SelectMessage.message_reseive_complete & vbNewLine & vbNewLine & SelectMessage.message_support_ver & Application.ProductVersion & vbNewLine & SelectMessage.message_cont_ver & "SIM 1.00" & vbNewLine & vbNewLine & SelectMessage.message_copyright, DialogResult.Yes)
+                Dim box = Await Press(AddressOf Main.Ver.PerformClick, SelectMessage.message_reseive_complete & vbNewLine & vbNewLine & SelectMessage.message_support_ver & Application.ProductVersion & vbNewLine & SelectMessage.message_cont_ver & "SIM 1.00" & vbNewLine & vbNewLine & SelectMessage.message_copyright, DialogResult.Yes)
 
                 Dim before = line.Log
                 Using d As New Dialogs(DialogResult.No)

@@ -6,21 +6,6 @@ Imports EW2C_SupportSoftware
 <Collection("Program")>
 Public Class MotionTests
 
-    ''' <summary>Presses a button or item and waits for the program's box with the given text.</summary>
-    Friend Shared Async Function Press(click As Action, until As String, ParamArray answers() As Object) As Task(Of Dialogs)
-        Await Idle()
-        Dim d As New Dialogs(answers)
-        click()
-        Try
-            Await WaitFor(Function() d.Texts.Contains(until))
-        Catch ex As TimeoutException
-            Throw New TimeoutException("boxes shown: " & String.Join(" / ", d.Texts), ex)
-        Finally
-            d.Dispose()
-        End Try
-        Return d
-    End Function
-
     Private Shared Async Function Home() As Task
         Await Press(AddressOf Main.ORG.PerformClick, SelectMessage.message_complete, DialogResult.Yes)
     End Function

@@ -28,7 +28,7 @@ Public Class SpecialModeTests
             Async Function(line)
                 Await MainWindowConnected()
                 Assert.True(Main.MOMCH.Visible)
-                Await MotionTests.Press(AddressOf Main.MOMCH.PerformClick, SelectMessage.message_momch_complete, DialogResult.Yes)
+                Await Press(AddressOf Main.MOMCH.PerformClick, SelectMessage.message_momch_complete, DialogResult.Yes)
                 Assert.Contains("> @0,MOMCH", line.Log)
             End Function)
     End Sub
@@ -40,11 +40,11 @@ Public Class SpecialModeTests
                 Await MainWindowConnected()
                 Main.MainTabControl.SelectedTab = Main.EasyTabPage
                 Main.DataGridViewPNT(1, 0).Value = "A" : Main.DataGridViewPNT(2, 0).Value = "3.00" : Main.DataGridViewPNT(3, 0).Value = "100"
-                Await MotionTests.Press(AddressOf Main.W_PNT.PerformClick, SelectMessage.message_send_complete, DialogResult.Yes)
+                Await Press(AddressOf Main.W_PNT.PerformClick, SelectMessage.message_send_complete, DialogResult.Yes)
                 Main.EasyAct1ComboBox.Text = "ORG" : Main.EasyAct2TextBox.Text = "100"
                 Main.EasyAct3ComboBox.Text = "MOVP,0" : Main.EasyAct4TextBox.Text = "100"
                 Main.EasyTimes1TextBox.Text = "2"
-                Await MotionTests.Press(AddressOf Main.EasyStartButton.PerformClick, SelectMessage.message_complete, DialogResult.Yes)
+                Await Press(AddressOf Main.EasyStartButton.PerformClick, SelectMessage.message_complete, DialogResult.Yes)
                 Assert.Equal("2", Main.EasyTimes2TextBox.Text)
                 Assert.Equal(2, line.Log.Split(CChar(vbLf)).Count(Function(l) l.Contains("> @0,MOVP,0")))
 
