@@ -206,6 +206,11 @@ Cell_error:
             Case Else
         End Select
     End Sub
+    ' Under Mono typed text is parsed into the type of the value the cell holds, so a cell that
+    ' holds a number would refuse "x" or "12.7" before the check below: the edit starts from text.
+    Private Sub DataGridViewPRM_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles DataGridViewPRM.CellBeginEdit
+        DataGridViewPRM(e.ColumnIndex, e.RowIndex).Value = CStr(DataGridViewPRM(e.ColumnIndex, e.RowIndex).Value)
+    End Sub
     ' Under Mono CellValidated comes before the typed text is stored, so the check runs at CellEndEdit.
     Private Sub DataGridViewPRM_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewPRM.CellEndEdit
 

@@ -41,7 +41,7 @@ Partial Module SelectMessage
     Public message_reseive_complete As String       'データ受信完了のメッセージ
 
     Public message_init_complete As String          '初期化完了のメッセージ
-    Public message_momch_complete As String         '強制OFF完了のメッセージ
+    Public message_momch_complete As String         'メモリーチェック完了のメッセージ
 
     Public title_data As String                     'データエラーのメッセージのタイトル
     Public message_data_over_error As String        'データオーバー入力エラーのメッセージ
@@ -132,8 +132,8 @@ Partial Module SelectMessage
     Public title_iprm As String                      'IPRM文送信メッセージのタイトル
     Public message_qiprm As String                   'IPRM文送信メッセージのボタン実行メッセージ
 
-    Public title_momch As String                     '強制OFFメッセージのタイトル
-    Public message_qmomch As String                  '強制OFFメッセージのタイトル
+    Public title_momch As String                     'メモリーチェックメッセージのタイトル
+    Public message_qmomch As String                  'メモリーチェックメッセージのタイトル
 
     Public title_size_detection As String            'サイズ検出メッセージのタイトル
     ''' <summary>
@@ -228,22 +228,22 @@ Partial Module SelectMessage
     ''' out the parameter grid: one row per Hand_PRM_Title entry with its number, unit and explanation.
     ''' </summary>
     Public Sub select_language_change()
-        '行ごとに 単位, 初期値, 説明(日本語), 説明(英語)。行8〜12の説明はParameter_Grid_First_Inputが入れる
+        '行ごとに 単位, 初期値(現在設定値にも入れる。機種ごとの値は機種が入れるまで0), 説明(日本語), 説明(英語)。行8〜12の説明はParameter_Grid_First_Inputが入れる
         Dim PrmRows(,) As String = {
-            {"-", "", "機種番号", "Actuator type"},
-            {"0.01mm", "", "+側ソフトリミット", "Software limit (+ side)"},
-            {"0.01mm", "", "-側ソフトリミット", "Software limit (- side)"},
+            {"-", "0", "機種番号", "Actuator type"},
+            {"0.01mm", "0", "+側ソフトリミット", "Software limit (+ side)"},
+            {"0.01mm", "0", "-側ソフトリミット", "Software limit (- side)"},
             {"-", "0", "原点復帰方向", "Origin return direction"},
             {"mm/s", "10", "押付速度", "Pushing speed"},
             {"0.01mm", "100", "低速移動距離", "Low speed distance"},
             {"0.01mm", "10", "位置決め幅", "Positioning width"},
-            {"mm/s", "", "原点復帰速度", "Origin return speed"},
+            {"mm/s", "0", "原点復帰速度", "Origin return speed"},
             {"-", "0", "", ""},
-            {"mm/s", "", "", ""},
-            {"mm/s", "", "", ""},
-            {"-", "", "", ""},
-            {"-", "", "", ""},
-            {"0.01mm", "", "ストローク", "Stroke"},
+            {"mm/s", "0", "", ""},
+            {"mm/s", "0", "", ""},
+            {"-", "0", "", ""},
+            {"-", "0", "", ""},
+            {"0.01mm", "0", "ストローク", "Stroke"},
             {"mm/s", "10", "ティーチング速度", "Teaching speed"},
             {"0.01mm", "10", "ティーチング移動量", "Teaching step distance"},
             {"-", "0", "ティーチング押付力", "Teaching force"},
@@ -278,7 +278,7 @@ Partial Module SelectMessage
             message_reseive_no_error = "応答がありません。"
             message_reseive_complete = "データ受信が完了しました。"
             message_init_complete = "初期化が完了しました。"
-            message_momch_complete = "強制OFFが完了しました。"
+            message_momch_complete = "メモリーチェックが完了しました。"
             title_data = "データエラー"
             message_data_over_error = "入力範囲を超えています。"
             message_speed_data_error = "速度データが正しくありません。"
@@ -341,8 +341,8 @@ Partial Module SelectMessage
             message_qipnt = "ポイントデータを初期化しますか？"
             title_iprm = "パラメータ初期化"
             message_qiprm = "パラメータデータを初期化しますか？"
-            title_momch = "強制OFF"
-            message_qmomch = "強制OFFを実行しますか？"
+            title_momch = "メモリーチェック"
+            message_qmomch = "メモリーチェックを実行しますか？"
             title_size_detection = "サイズ検出"
             message_qsize_max_detection = "サイズ検出(最大側)を実行しますか？"
             message_qsize_min_detection = "サイズ検出(最小側)を実行しますか？"
@@ -410,7 +410,7 @@ Partial Module SelectMessage
             message_reseive_no_error = "No reply."
             message_reseive_complete = "Receiving data is complete."
             message_init_complete = "Initialization is complete."
-            message_momch_complete = "Forced OFF is complete."
+            message_momch_complete = "Memory check is complete."
             title_data = "Data error"
             message_data_over_error = "The value is out of range."
             message_speed_data_error = "The speed data is not valid."
@@ -473,8 +473,8 @@ Partial Module SelectMessage
             message_qipnt = "Initialize the point data?"
             title_iprm = "Initialize parameters"
             message_qiprm = "Initialize the parameter data?"
-            title_momch = "Forced OFF"
-            message_qmomch = "Run forced OFF?"
+            title_momch = "Memory check"
+            message_qmomch = "Run the memory check?"
             title_size_detection = "Size detection"
             message_qsize_max_detection = "Run size detection (maximum side)?"
             message_qsize_min_detection = "Run size detection (minimum side)?"
@@ -527,7 +527,7 @@ Partial Module SelectMessage
             ' 2回目以降は行を追加せず、説明の言語だけを入れ替える
             If .Rows.Count = 0 Then
                 For i = 0 To Hand_PRM_Title.Num - 1
-                    .Rows.Add(New String() {CInt([Enum].Parse(GetType(Hand_PRM_No), [Enum].GetName(GetType(Hand_PRM_Title), i))), "", "", PrmRows(i, 0), PrmRows(i, 1)})
+                    .Rows.Add(New String() {CInt([Enum].Parse(GetType(Hand_PRM_No), [Enum].GetName(GetType(Hand_PRM_Title), i))), PrmRows(i, 1), "", PrmRows(i, 0), PrmRows(i, 1)})
                 Next
             End If
             For i = 0 To Hand_PRM_Title.Num - 1

@@ -80,8 +80,7 @@ Public Class DataJobTests
                 Await MainWindowConnected()
                 Dim prm = Main.DataGridViewPRM
                 Main.SettingTabControl.SelectedIndex = 1
-                Await Press(AddressOf Main.PRM.PerformClick, SelectMessage.message_reseive_complete, DialogResult.Yes)
-                Assert.Equal("1000", CStr(prm(1, 1).Value))
+                ' Sent straight after the scan: every row holds a value to send.
                 prm(1, 1).Value = 900 : prm(1, 13).Value = 900 : prm(1, 20).Value = 50
                 Await Press(AddressOf Main.W_PRM.PerformClick, SelectMessage.message_send_complete, DialogResult.Yes)
                 Assert.Contains("> @0,WPRM,35,50", line.Log)

@@ -29,6 +29,14 @@ Public Class FileTests
     <Fact>
     Public Sub ASavedFileReadBackByOpenGivesTheSameGrids()
         StartOffline("72:EW2H8")
+        Dim file = TempFile()
+        ' Saved straight after the start, before any 新規作成 or 開く: every listed parameter holds a number.
+        Using d As New Dialogs(DialogResult.Yes, file)
+            Main.Data_Save.PerformClick()
+            Assert.Equal(SelectMessage.message_save_ok, d.Last)
+        End Using
+        Assert.All(IO.File.ReadAllLines(file).Skip(33), Sub(l) Assert.Matches("^PRM\d+=,(-?\d+|\*\*|[0-9A-F]),", l))
+        IO.File.Delete(file)
         Using d As New Dialogs(DialogResult.No)
             Main.New_Data.PerformClick()
         End Using
@@ -36,7 +44,6 @@ Public Class FileTests
         pnt(1, 0).Value = "A" : pnt(2, 0).Value = "12.50" : pnt(3, 0).Value = "100" : pnt(5, 0).Value = "first"
         pnt(1, 31).Value = "U" : pnt(2, 31).Value = "7.50" : pnt(3, 31).Value = "50" : pnt(4, 31).Value = "3"
         prm(1, 3).Value = 1 : prm(1, 22).Value = "B" : prm(1, 24).Value = 7
-        Dim file = TempFile()
 
         Using d As New Dialogs(DialogResult.Yes, file)
             Main.Data_Save.PerformClick()

@@ -125,10 +125,10 @@ Public Class OfflineTests
         Edit(prm, 1, 22, "G")
         Assert.Equal(prm(4, 22).Value, prm(1, 22).Value)
         Using d As New Dialogs()
-            Edit(prm, 1, 5, "x")
+            Edit(prm, 1, 3, "x")
             Assert.Equal(SelectMessage.message_interger_error, d.Last)
         End Using
-        Assert.Equal(prm(4, 5).Value, prm(1, 5).Value)
+        Assert.Equal(prm(4, 3).Value, prm(1, 3).Value)
     End Sub
 
     <Fact>
