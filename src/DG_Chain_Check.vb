@@ -106,123 +106,125 @@ err_handle:
             ControllerActuatorNo(cont_set) = Mid(DataFormString, 4, 2)
             IsController(cont_set) = True
         End If
-        Select Case cont_set
+        If IsController(cont_set) = True Then
+            Select Case cont_set
 
-            Case 0
-                CheckBox0.BackColor = Color.Red
-                Main_Form.Act_No.Items.Add("0")
-                ' Only the first address added fills the empty Text, so it becomes the selected
-                ' controller and writes FirstRobotNo into the grid once.
-                If Main_Form.Act_No.Text = "" Then
-                    Main_Form.Act_No.Text = "0"
-                    Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
-                End If
-            Case 1
-                CheckBox1.BackColor = Color.Red
-                Main_Form.Act_No.Items.Add("1")
-                If Main_Form.Act_No.Text = "" Then
-                    Main_Form.Act_No.Text = "1"
-                    Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
-                End If
-            Case 2
-                CheckBox2.BackColor = Color.Red
-                Main_Form.Act_No.Items.Add("2")
-                If Main_Form.Act_No.Text = "" Then
-                    Main_Form.Act_No.Text = "2"
-                    Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
-                End If
-            Case 3
-                CheckBox3.BackColor = Color.Red
-                Main_Form.Act_No.Items.Add("3")
-                If Main_Form.Act_No.Text = "" Then
-                    Main_Form.Act_No.Text = "3"
-                    Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
-                End If
-            Case 4
-                CheckBox4.BackColor = Color.Red
-                Main_Form.Act_No.Items.Add("4")
-                If Main_Form.Act_No.Text = "" Then
-                    Main_Form.Act_No.Text = "4"
-                    Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
-                End If
-            Case 5
-                CheckBox5.BackColor = Color.Red
-                Main_Form.Act_No.Items.Add("5")
-                If Main_Form.Act_No.Text = "" Then
-                    Main_Form.Act_No.Text = "5"
-                    Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
-                End If
-            Case 6
-                CheckBox6.BackColor = Color.Red
-                Main_Form.Act_No.Items.Add("6")
-                If Main_Form.Act_No.Text = "" Then
-                    Main_Form.Act_No.Text = "6"
-                    Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
-                End If
-            Case 7
-                CheckBox7.BackColor = Color.Red
-                Main_Form.Act_No.Items.Add("7")
-                If Main_Form.Act_No.Text = "" Then
-                    Main_Form.Act_No.Text = "7"
-                    Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
-                End If
-            Case 8
-                CheckBox8.BackColor = Color.Red
-                Main_Form.Act_No.Items.Add("8")
-                If Main_Form.Act_No.Text = "" Then
-                    Main_Form.Act_No.Text = "8"
-                    Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
-                End If
-            Case 9
-                CheckBox9.BackColor = Color.Red
-                Main_Form.Act_No.Items.Add("9")
-                If Main_Form.Act_No.Text = "" Then
-                    Main_Form.Act_No.Text = "9"
-                    Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
-                End If
-            Case 10
-                CheckBox10.BackColor = Color.Red
-                Main_Form.Act_No.Items.Add("A")
-                If Main_Form.Act_No.Text = "" Then
-                    Main_Form.Act_No.Text = "A"
-                    Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
-                End If
-            Case 11
-                CheckBox11.BackColor = Color.Red
-                Main_Form.Act_No.Items.Add("B")
-                If Main_Form.Act_No.Text = "" Then
-                    Main_Form.Act_No.Text = "B"
-                    Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
-                End If
-            Case 12
-                CheckBox12.BackColor = Color.Red
-                Main_Form.Act_No.Items.Add("C")
-                If Main_Form.Act_No.Text = "" Then
-                    Main_Form.Act_No.Text = "C"
-                    Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
-                End If
-            Case 13
-                CheckBox13.BackColor = Color.Red
-                Main_Form.Act_No.Items.Add("D")
-                If Main_Form.Act_No.Text = "" Then
-                    Main_Form.Act_No.Text = "D"
-                    Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
-                End If
-            Case 14
-                CheckBox14.BackColor = Color.Red
-                Main_Form.Act_No.Items.Add("E")
-                If Main_Form.Act_No.Text = "" Then
-                    Main_Form.Act_No.Text = "E"
-                    Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
-                End If
-            Case 15
-                CheckBox15.BackColor = Color.Red
-                Main_Form.Act_No.Items.Add("F")
-                If Main_Form.Act_No.Text = "" Then
-                    Main_Form.Act_No.Text = "F"
-                    Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
-                End If
-        End Select
+                Case 0
+                    CheckBox0.BackColor = Color.Red
+                    Main_Form.Act_No.Items.Add("0")
+                    ' Only the first address added fills the empty Text, so it becomes the selected
+                    ' controller and writes FirstRobotNo into the grid once.
+                    If Main_Form.Act_No.Text = "" Then
+                        Main_Form.Act_No.Text = "0"
+                        Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
+                    End If
+                Case 1
+                    CheckBox1.BackColor = Color.Red
+                    Main_Form.Act_No.Items.Add("1")
+                    If Main_Form.Act_No.Text = "" Then
+                        Main_Form.Act_No.Text = "1"
+                        Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
+                    End If
+                Case 2
+                    CheckBox2.BackColor = Color.Red
+                    Main_Form.Act_No.Items.Add("2")
+                    If Main_Form.Act_No.Text = "" Then
+                        Main_Form.Act_No.Text = "2"
+                        Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
+                    End If
+                Case 3
+                    CheckBox3.BackColor = Color.Red
+                    Main_Form.Act_No.Items.Add("3")
+                    If Main_Form.Act_No.Text = "" Then
+                        Main_Form.Act_No.Text = "3"
+                        Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
+                    End If
+                Case 4
+                    CheckBox4.BackColor = Color.Red
+                    Main_Form.Act_No.Items.Add("4")
+                    If Main_Form.Act_No.Text = "" Then
+                        Main_Form.Act_No.Text = "4"
+                        Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
+                    End If
+                Case 5
+                    CheckBox5.BackColor = Color.Red
+                    Main_Form.Act_No.Items.Add("5")
+                    If Main_Form.Act_No.Text = "" Then
+                        Main_Form.Act_No.Text = "5"
+                        Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
+                    End If
+                Case 6
+                    CheckBox6.BackColor = Color.Red
+                    Main_Form.Act_No.Items.Add("6")
+                    If Main_Form.Act_No.Text = "" Then
+                        Main_Form.Act_No.Text = "6"
+                        Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
+                    End If
+                Case 7
+                    CheckBox7.BackColor = Color.Red
+                    Main_Form.Act_No.Items.Add("7")
+                    If Main_Form.Act_No.Text = "" Then
+                        Main_Form.Act_No.Text = "7"
+                        Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
+                    End If
+                Case 8
+                    CheckBox8.BackColor = Color.Red
+                    Main_Form.Act_No.Items.Add("8")
+                    If Main_Form.Act_No.Text = "" Then
+                        Main_Form.Act_No.Text = "8"
+                        Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
+                    End If
+                Case 9
+                    CheckBox9.BackColor = Color.Red
+                    Main_Form.Act_No.Items.Add("9")
+                    If Main_Form.Act_No.Text = "" Then
+                        Main_Form.Act_No.Text = "9"
+                        Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
+                    End If
+                Case 10
+                    CheckBox10.BackColor = Color.Red
+                    Main_Form.Act_No.Items.Add("A")
+                    If Main_Form.Act_No.Text = "" Then
+                        Main_Form.Act_No.Text = "A"
+                        Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
+                    End If
+                Case 11
+                    CheckBox11.BackColor = Color.Red
+                    Main_Form.Act_No.Items.Add("B")
+                    If Main_Form.Act_No.Text = "" Then
+                        Main_Form.Act_No.Text = "B"
+                        Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
+                    End If
+                Case 12
+                    CheckBox12.BackColor = Color.Red
+                    Main_Form.Act_No.Items.Add("C")
+                    If Main_Form.Act_No.Text = "" Then
+                        Main_Form.Act_No.Text = "C"
+                        Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
+                    End If
+                Case 13
+                    CheckBox13.BackColor = Color.Red
+                    Main_Form.Act_No.Items.Add("D")
+                    If Main_Form.Act_No.Text = "" Then
+                        Main_Form.Act_No.Text = "D"
+                        Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
+                    End If
+                Case 14
+                    CheckBox14.BackColor = Color.Red
+                    Main_Form.Act_No.Items.Add("E")
+                    If Main_Form.Act_No.Text = "" Then
+                        Main_Form.Act_No.Text = "E"
+                        Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
+                    End If
+                Case 15
+                    CheckBox15.BackColor = Color.Red
+                    Main_Form.Act_No.Items.Add("F")
+                    If Main_Form.Act_No.Text = "" Then
+                        Main_Form.Act_No.Text = "F"
+                        Main_Form.DataGridViewPRM.Item(1, 0).Value = FirstRobotNo
+                    End If
+            End Select
+        End If
 
         ' RendData is cleared through index 80 after every reply, so it must hold at least 81
         ' elements.
