@@ -1492,7 +1492,7 @@ Module Initilize
                 If syokika = True Then
                     Main_Form.DataGridViewPRM.Item(1, 1).Value = 10
                     Main_Form.DataGridViewPRM.Item(1, 2).Value = -1600
-                    Main_Form.DataGridViewPRM.Item(1, 7).Value = 20
+                    Main_Form.DataGridViewPRM.Item(1, 7).Value = 10
                     Main_Form.DataGridViewPRM.Item(1, 9).Value = 0
                     Main_Form.DataGridViewPRM.Item(1, 10).Value = 0
                     Main_Form.DataGridViewPRM.Item(1, 11).Value = 0
@@ -1547,7 +1547,7 @@ Module Initilize
                 If syokika = True Then
                     Main_Form.DataGridViewPRM.Item(1, 1).Value = 10
                     Main_Form.DataGridViewPRM.Item(1, 2).Value = -2100
-                    Main_Form.DataGridViewPRM.Item(1, 7).Value = 20
+                    Main_Form.DataGridViewPRM.Item(1, 7).Value = 10
                     Main_Form.DataGridViewPRM.Item(1, 9).Value = 0
                     Main_Form.DataGridViewPRM.Item(1, 10).Value = 0
                     Main_Form.DataGridViewPRM.Item(1, 11).Value = 0
@@ -1602,7 +1602,7 @@ Module Initilize
                 If syokika = True Then
                     Main_Form.DataGridViewPRM.Item(1, 1).Value = 10
                     Main_Form.DataGridViewPRM.Item(1, 2).Value = -2600
-                    Main_Form.DataGridViewPRM.Item(1, 7).Value = 20
+                    Main_Form.DataGridViewPRM.Item(1, 7).Value = 10
                     Main_Form.DataGridViewPRM.Item(1, 9).Value = 0
                     Main_Form.DataGridViewPRM.Item(1, 10).Value = 0
                     Main_Form.DataGridViewPRM.Item(1, 11).Value = 0
