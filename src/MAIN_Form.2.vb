@@ -337,7 +337,7 @@ Partial Public Class Main_Form
         Me.AdressGroupBox13.Name = "AdressGroupBox13"
         Me.AdressGroupBox13.Padding = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.AdressGroupBox13.Size = New System.Drawing.Size(344, 70)
-        Me.AdressGroupBox13.TabIndex = NormalTimerInterval
+        Me.AdressGroupBox13.TabIndex = 50
         Me.AdressGroupBox13.TabStop = False
         Me.AdressGroupBox13.Text = "Adress.D"
         '
