@@ -128,7 +128,13 @@ ErrorMsg:
                 PutSendDataPosition = PutSendDataPosition + 1
                 SendTiming = True
             Case Else
-                DataList.SendFreeData(PutSendDataPosition) = CByte(Asc(e.KeyChar))
+                Dim AscCode As Integer = Asc(e.KeyChar)
+                ' Characters that do not fit in one byte are not entered.
+                If AscCode < 0 Or AscCode > 255 Then
+                    e.Handled = True
+                    Exit Sub
+                End If
+                DataList.SendFreeData(PutSendDataPosition) = CByte(AscCode)
                 PutSendDataPosition = PutSendDataPosition + 1
         End Select
 
