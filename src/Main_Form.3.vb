@@ -82,7 +82,7 @@ errsyori:
         joken = Len(command)
 
         '<<<駆動コントローラ番号の格納（１バイト目アドレス）>>>
-        Select Case adress
+        Select Case If(IsNumeric(adress), CDbl(adress), -1)
             Case 0 To 9
                 DataList.SendData(1) = CByte(adress.ToString) + &H30
             Case Else
@@ -422,7 +422,7 @@ errsyori:
 
                 ' Example: 5 bytes are read first and 3 more are stored at 5 to 7. i becomes 8, so
                 ' the next check reads RendData(7).
-                i = end_ + i
+                i = end_ + byte_suu
             End If
         Next k
 
