@@ -462,7 +462,7 @@ Partial Class Main_Form
         Me.EasyActLabel11.Location = New System.Drawing.Point(319, 28)
         Me.EasyActLabel11.Name = "EasyActLabel11"
         Me.EasyActLabel11.Size = New System.Drawing.Size(137, 18)
-        Me.EasyActLabel11.TabIndex = NormalTimerInterval
+        Me.EasyActLabel11.TabIndex = 50
         Me.EasyActLabel11.Text = "コマンド入力"
         Me.EasyActLabel11.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
