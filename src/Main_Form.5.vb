@@ -446,7 +446,7 @@ Partial Public Class Main_Form
                     If InStr(jusindata, "NG", vbBinaryCompare) Then
                         jusindata = Mid(jusindata, 4, Len(jusindata) - 4)
                         commatigyou = InStr(jusindata, ",", vbBinaryCompare)
-                        jusindata = Mid(jusindata, commatigyou + 1, Len(jusindata) - (commatigyou + 1))
+                        jusindata = Mid(jusindata, commatigyou + 1, Len(jusindata) - commatigyou)
                     ElseIf InStr(jusindata, "OK", vbBinaryCompare) Then
                         jusindata = Mid(jusindata, 4, Len(jusindata) - 4)
                     End If
