@@ -48,9 +48,8 @@ Partial Public Class Main_Form
                 My.Application.DoEvents()
                 ' Reset so that a later pass shows text only if outou becomes True again.
                 outou = False
-                ' Next then raises i to kaisuu, so exactly one further pass still runs after a
-                ' reply.
-                i = kaisuu - 1
+                ' Only the first reply is shown, so polling ends here.
+                Exit For
             End If
         Next
 
