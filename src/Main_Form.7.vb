@@ -2009,6 +2009,7 @@ LOOP_END_2:
                                 DataList.AllMonitorNo = i
                                 Application.DoEvents()
                                 受信データ.Text = 受信データ.Text & vbCrLf
+                                tuusin_error = False
                                 Call jusin_kaisuu_hyouji(1, 3, 31, False)
                                 If tuusin_error Then
                                     DataList.AllMonitorData(i) = ""
