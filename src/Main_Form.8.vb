@@ -243,6 +243,7 @@ error_label:
 
 error_Label:
         '＊＊＊ファイル指定に問題がある場合の対処
+        FileClose(1)
         MsgBox(SelectMessage.message_save_open_error, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, SelectMessage.title_open)
     End Sub ' 開く処理
 
@@ -655,7 +656,7 @@ error_label:
                 Pnt_Grid = DataGridViewPNT.CurrentCellAddress.Y
                 DataGridViewPNT(2, Int(Pnt_Grid)).Value = Teach_Pos.Text
             ElseIf Suuti_Input.Checked = True And Mokuhyou.Checked = False Then
-                SettingTabControl.SelectedTab = PointTabPage
+                SettingTabControl.SelectedTab = ParameterTabPage
                 GRID_ALL_VISIBLE(1, 0)
                 My.Application.DoEvents()
                 ' The parameter row holds the position times 100; for example, 12.34 becomes 1234.

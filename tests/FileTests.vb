@@ -80,6 +80,18 @@ Public Class FileTests
         StartOffline()
         Main.DataGridViewPNT(1, 2).Value = "C"
         Dim file = TempFile()
+        ' An empty file fails at its first read; that must not keep the file open for the next save.
+        IO.File.WriteAllText(file, "")
+        Using d As New Dialogs(DialogResult.No, file)
+            Main.Data_Open.PerformClick()
+            Assert.Equal(SelectMessage.message_save_open_error, d.Last)
+        End Using
+        Dim saved = TempFile()
+        Using d As New Dialogs(DialogResult.Yes, saved)
+            Main.Data_Save.PerformClick()
+            Assert.Equal(SelectMessage.message_save_ok, d.Last)
+        End Using
+        IO.File.Delete(saved)
         IO.File.WriteAllText(file, "hello,world" & vbCrLf)
 
         Using d As New Dialogs(DialogResult.No, file)
