@@ -43,9 +43,14 @@ ConfirmationAgain:
                     cancel_check = Data_Save_Function(sender, e)
                     ' A cancelled save dialog returns 0 and jumps back with end_check still vbYes,
                     ' so the dialog opens again. Only a saved file (1) or a failed save (2) leaves
-                    ' the loop, and 2 still goes on to close.
+                    ' the loop, and 2 keeps the form open.
                     If cancel_check = 0 Then
                         GoTo ConfirmationAgain
+                    End If
+                    If cancel_check = 2 Then
+                        MsgBox(SelectMessage.message_save_open_error, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, SelectMessage.title_save)
+                        e.Cancel = True
+                        Exit Sub
                     End If
                 Case vbNo
                     Exit Do
@@ -452,6 +457,10 @@ ConfirmationAgain:
                     cancel_check = Data_Save_Function(sender, e)
                     If cancel_check = 0 Then
                         GoTo ConfirmationAgain
+                    End If
+                    If cancel_check = 2 Then
+                        MsgBox(SelectMessage.message_save_open_error, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, SelectMessage.title_save)
+                        Exit Sub
                     End If
                 Case vbNo
                     Exit Do

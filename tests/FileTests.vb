@@ -110,5 +110,11 @@ Public Class FileTests
             Assert.Equal(SelectMessage.message_qsave, d.Last)
         End Using
         Assert.True(Main.Visible)
+        ' A save that fails (no file can be made there) says so and keeps the window and its data.
+        Using d As New Dialogs(DialogResult.Yes, "/sys/kernel/unsaved.csv")
+            Main.閉じるToolStripMenuItem.PerformClick()
+            Assert.Equal(SelectMessage.message_save_open_error, d.Last)
+        End Using
+        Assert.True(Main.Visible)
     End Sub
 End Class
