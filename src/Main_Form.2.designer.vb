@@ -376,7 +376,7 @@ Partial Public Class Main_Form
         Me.Column3.ReadOnly = True
         Me.Column3.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
         Me.Column3.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
-        Me.Column3.Width = NormalTimerInterval
+        Me.Column3.Width = 50
         '
         'Column4
         '

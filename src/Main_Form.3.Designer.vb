@@ -441,7 +441,7 @@ Partial Class Main_Form
         '
         Me.SetU_HajiSpeedUnitLabel.AutoSize = True
         Me.SetU_HajiSpeedUnitLabel.Font = New System.Drawing.Font("メイリオ", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.SetU_HajiSpeedUnitLabel.Location = New System.Drawing.Point(394, NormalTimerInterval)
+        Me.SetU_HajiSpeedUnitLabel.Location = New System.Drawing.Point(394, 50)
         Me.SetU_HajiSpeedUnitLabel.Name = "SetU_HajiSpeedUnitLabel"
         Me.SetU_HajiSpeedUnitLabel.Size = New System.Drawing.Size(44, 18)
         Me.SetU_HajiSpeedUnitLabel.TabIndex = 51
@@ -459,7 +459,7 @@ Partial Class Main_Form
         'SetU_HajiSpeedNameLabel
         '
         Me.SetU_HajiSpeedNameLabel.Font = New System.Drawing.Font("メイリオ", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.SetU_HajiSpeedNameLabel.Location = New System.Drawing.Point(220, NormalTimerInterval)
+        Me.SetU_HajiSpeedNameLabel.Location = New System.Drawing.Point(220, 50)
         Me.SetU_HajiSpeedNameLabel.Name = "SetU_HajiSpeedNameLabel"
         Me.SetU_HajiSpeedNameLabel.Size = New System.Drawing.Size(118, 18)
         Me.SetU_HajiSpeedNameLabel.TabIndex = 49
@@ -511,7 +511,7 @@ Partial Class Main_Form
         '
         Me.SetU_SpeedUnitLabel.AutoSize = True
         Me.SetU_SpeedUnitLabel.Font = New System.Drawing.Font("メイリオ", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.SetU_SpeedUnitLabel.Location = New System.Drawing.Point(176, NormalTimerInterval)
+        Me.SetU_SpeedUnitLabel.Location = New System.Drawing.Point(176, 50)
         Me.SetU_SpeedUnitLabel.Name = "SetU_SpeedUnitLabel"
         Me.SetU_SpeedUnitLabel.Size = New System.Drawing.Size(44, 18)
         Me.SetU_SpeedUnitLabel.TabIndex = 35
@@ -529,7 +529,7 @@ Partial Class Main_Form
         'SetU_SpeedNameLabel
         '
         Me.SetU_SpeedNameLabel.Font = New System.Drawing.Font("メイリオ", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.SetU_SpeedNameLabel.Location = New System.Drawing.Point(7, NormalTimerInterval)
+        Me.SetU_SpeedNameLabel.Location = New System.Drawing.Point(7, 50)
         Me.SetU_SpeedNameLabel.Name = "SetU_SpeedNameLabel"
         Me.SetU_SpeedNameLabel.Size = New System.Drawing.Size(108, 18)
         Me.SetU_SpeedNameLabel.TabIndex = 33
@@ -599,7 +599,7 @@ Partial Class Main_Form
         '
         Me.SetA_SpeedUnitLabel.AutoSize = True
         Me.SetA_SpeedUnitLabel.Font = New System.Drawing.Font("メイリオ", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.SetA_SpeedUnitLabel.Location = New System.Drawing.Point(159, NormalTimerInterval)
+        Me.SetA_SpeedUnitLabel.Location = New System.Drawing.Point(159, 50)
         Me.SetA_SpeedUnitLabel.Name = "SetA_SpeedUnitLabel"
         Me.SetA_SpeedUnitLabel.Size = New System.Drawing.Size(44, 18)
         Me.SetA_SpeedUnitLabel.TabIndex = 35

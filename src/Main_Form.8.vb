@@ -317,7 +317,7 @@ error_label:
             My.Application.DoEvents()
         Else
             'ノーマルの状態の固有の数字
-            Button_Command = NormalTimerInterval
+            Button_Command = 50
         End If
 
         Exit Sub

@@ -65,7 +65,7 @@ ConfirmationAgain:
         ' whole application at once.
         Application.DoEvents()
 
-        Button_Command = NormalTimerInterval
+        Button_Command = 50
         Call M_LOOP_1()
 
         End

@@ -602,7 +602,7 @@ Partial Class Main_Form
         '
         'Timer1
         '
-        Me.Timer1.Interval = Main_Form.NormalTimerInterval
+        Me.Timer1.Interval = NormalTimerInterval
         '
         'ToolStrip2
         '
