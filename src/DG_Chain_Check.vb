@@ -1,7 +1,7 @@
 Imports System.IO.Ports
 Public Class DG_Chain_Check
 
-    Dim AA As String
+    Dim ClockText As String
     ''' <summary>
     ''' Parameter number from the first reply; 0 means none has been read yet.
     ''' </summary>
@@ -330,9 +330,9 @@ err_handle:
         Next
         '不安定な操作を約束するために３秒ほど経ってから書き込み可能とする
         Main_Form.Timer3.Enabled = True
-        AA = My.Computer.Clock.LocalTime
+        ClockText = My.Computer.Clock.LocalTime
         ' Drops the last three characters, so a time ending in ":ss" loses its seconds.
-        Main_Form.Clock_Hyouji.Text = Mid(AA, 1, Len(AA) - 3)
+        Main_Form.Clock_Hyouji.Text = Mid(ClockText, 1, Len(ClockText) - 3)
         'そもそも動作が確立していなければ接続をやり直してもらう
         Call MonitorControl.DisplayAdressEnable()
         ' Still 0 after the scan means no controller returned a nonzero number, so the user

@@ -3,8 +3,8 @@ Partial Public Class Main_Form
 
     '===============命令を統率するためのループ===============
     Private Sub M_LOOP_1()
-        Dim a As String '現在時刻を代入するための変数
-        Dim b As Int32  '送信する機種を判別するため、番号代入用変数
+        Dim clock_text As String '現在時刻を代入するための変数
+        Dim pass_command As Int32  '送信する機種を判別するため、番号代入用変数
         Dim i As Int32
         Dim j As Int32
 
@@ -41,7 +41,7 @@ Partial Public Class Main_Form
             Application.DoEvents()
             ' Snapshot of the command before the Select runs. The end of the loop compares it with
             ' Button_Command to tell whether this pass or an event handler queued another command.
-            b = Button_Command
+            pass_command = Button_Command
             Select Case Button_Command
                 Case 0
                     SettingTabControl.SelectedTab = PointTabPage
@@ -64,8 +64,8 @@ Partial Public Class Main_Form
                             Call tuusin_NG_Data_sousin(Button_Command, 0)
                         End If
                     Else
-                        ' Queues the motion poll (Case 2) for the next pass. Because b still holds
-                        ' 0, the idle reset at the end of the loop does not overwrite it.
+                        ' Queues the motion poll (Case 2) for the next pass. Because pass_command
+                        ' still holds 0, the idle reset at the end of the loop does not overwrite it.
                         Button_Command = 2
                     End If
                 Case 1
@@ -1918,13 +1918,13 @@ LOOP_END_2:
                         Call command_sousin_free()
                     End If
                     Application.DoEvents()
-                    a = My.Computer.Clock.LocalTime
+                    clock_text = My.Computer.Clock.LocalTime
                     ' Drops the last three characters of the time text, so a value ending in ":ss"
                     ' loses its seconds.
-                    Clock_Hyouji.Text = Mid(a, 1, Len(a) - 3)
+                    Clock_Hyouji.Text = Mid(clock_text, 1, Len(clock_text) - 3)
                 Case 60
-                    a = My.Computer.Clock.LocalTime
-                    Clock_Hyouji.Text = Mid(a, 1, Len(a) - 3)
+                    clock_text = My.Computer.Clock.LocalTime
+                    Clock_Hyouji.Text = Mid(clock_text, 1, Len(clock_text) - 3)
                     Application.DoEvents()
 
                     受信データ.Text = ""
@@ -2181,8 +2181,8 @@ LOOP_END_2:
                     ' Idle pass: one receive call with no command sent, then a clock refresh.
                     Call jusin_kaisuu_hyouji(1, 15, "", False)
                     Application.DoEvents()
-                    a = My.Computer.Clock.LocalTime
-                    Clock_Hyouji.Text = Mid(a, 1, Len(a) - 3)
+                    clock_text = My.Computer.Clock.LocalTime
+                    Clock_Hyouji.Text = Mid(clock_text, 1, Len(clock_text) - 3)
 
             End Select
 LOOP_END:
@@ -2211,9 +2211,9 @@ LOOP_END:
             Else
                 ' The command is dropped to idle (56) only when nothing changed Button_Command
                 ' during this pass. A case that sets a follow-on command, such as 0 and 1 setting
-                ' 2, or a UI handler run by DoEvents, leaves b different from Button_Command, so
-                ' the new value runs on the next pass.
-                If b = Button_Command Then
+                ' 2, or a UI handler run by DoEvents, leaves pass_command different from
+                ' Button_Command, so the new value runs on the next pass.
+                If pass_command = Button_Command Then
                     Button_Command = 56
                 End If
             End If
