@@ -200,7 +200,7 @@ Partial Public Class Main_Form
         Dim hani_MCMD As Single
         Dim hani_BTE_rev As Single
         Dim hani_MCMD_rev As Single
-        Dim AZIK As Single
+        Dim RoboNo As Single
         Dim Grid_Data_d As Single
 
         ' Any conversion failure, such as a non-numeric model prefix or value, lands in
@@ -210,11 +210,11 @@ Partial Public Class Main_Form
         hani = 10.0
         ' The model number is taken from the first two characters of PRM0_Text, so "2x..." must
         ' start with digits.
-        AZIK = CSng(Microsoft.VisualBasic.Left(PRM0_Text.Text, 2))
+        RoboNo = CSng(Microsoft.VisualBasic.Left(PRM0_Text.Text, 2))
 
         ' There is no Case Else, so for a model not listed the limit stays 0. Only 0 then passes
         ' the column-3 range check.
-        Select Case AZIK
+        Select Case RoboNo
             Case 10 To 12
                 hani_BTE_rev = 1000.0
             Case 15 To 17
@@ -241,7 +241,7 @@ Partial Public Class Main_Form
                 hani_BTE_rev = 1000.0
         End Select
 
-        Select Case AZIK
+        Select Case RoboNo
             Case 10 To 12
                 hani_MCMD_rev = 1000.0
             Case 15 To 17
@@ -374,14 +374,14 @@ Err_handle:
         Dim hani_MCMD As Single
         Dim hani_MCMD_rev As Single
         Dim Grid_Data_d As Single
-        Dim AZIK As Single
+        Dim RoboNo As Single
 
         On Error GoTo Err_handle
 
         hani = 10.0
-        AZIK = CSng(Microsoft.VisualBasic.Left(PRM0_Text.Text, 2))
+        RoboNo = CSng(Microsoft.VisualBasic.Left(PRM0_Text.Text, 2))
 
-        Select Case AZIK
+        Select Case RoboNo
             Case 10 To 12
                 hani_BTE_rev = 1000.0
             Case 15 To 17
@@ -410,7 +410,7 @@ Err_handle:
                 hani_BTE_rev = 1000.0
         End Select
 
-        Select Case AZIK
+        Select Case RoboNo
             Case 10 To 12
                 hani_MCMD_rev = 1000.0
             Case 15 To 17
