@@ -1,4 +1,3 @@
-Imports EW2C_SupportSoftware.MODBUS
 Imports System.Threading
 Imports System.Resources
 
